@@ -95,7 +95,7 @@ Public Class scratch
             My.Computer.Clipboard.SetText(txt10.Text)
         End If
     End Sub
-    Private Sub butrun_Click(sender As Object, e As EventArgs) Handles butrun.Click
+    Private Sub butrun_Click(sender As Object, e As EventArgs) Handles butrun.Click, RunToolStripMenuItem.Click
         mode = "run"
         BackColor = Color.PaleTurquoise
         Label1.ForeColor = Color.Black
@@ -103,7 +103,7 @@ Public Class scratch
         Label3.ForeColor = Color.Black
         Label4.ForeColor = Color.Black
     End Sub
-    Private Sub butedit_Click(sender As Object, e As EventArgs) Handles butedit.Click
+    Private Sub butedit_Click(sender As Object, e As EventArgs) Handles butedit.Click, EditDataToolStripMenuItem.Click
         mode = "edit"
         BackColor = Color.Red
         Label1.ForeColor = Color.White
