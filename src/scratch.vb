@@ -34,65 +34,65 @@ Public Class scratch
     End Sub
     Private Sub but01_Click(sender As Object, e As EventArgs) Handles but01.Click
         ' The but boxes are TextBoxes used as labels. Clipboard.SetText rejects an empty string,
-        ' so the matching txt box must hold text.
+        ' so an empty txt box only clears the clipboard.
         If mode = "run" Then
             ' Clears the clipboard so only the plain text from this entry is left on it.
             My.Computer.Clipboard.Clear()
-            My.Computer.Clipboard.SetText(txt01.Text)
+            If txt01.Text <> "" Then My.Computer.Clipboard.SetText(txt01.Text)
         End If
     End Sub
     Private Sub but02_Click(sender As Object, e As EventArgs) Handles but02.Click
         If mode = "run" Then
             My.Computer.Clipboard.Clear()
-            My.Computer.Clipboard.SetText(txt02.Text)
+            If txt02.Text <> "" Then My.Computer.Clipboard.SetText(txt02.Text)
         End If
     End Sub
     Private Sub but03_Click(sender As Object, e As EventArgs) Handles but03.Click
         If mode = "run" Then
             My.Computer.Clipboard.Clear()
-            My.Computer.Clipboard.SetText(txt03.Text)
+            If txt03.Text <> "" Then My.Computer.Clipboard.SetText(txt03.Text)
         End If
     End Sub
     Private Sub but04_Click(sender As Object, e As EventArgs) Handles but04.Click
         If mode = "run" Then
             My.Computer.Clipboard.Clear()
-            My.Computer.Clipboard.SetText(txt04.Text)
+            If txt04.Text <> "" Then My.Computer.Clipboard.SetText(txt04.Text)
         End If
     End Sub
     Private Sub but05_Click(sender As Object, e As EventArgs) Handles but05.Click
         If mode = "run" Then
             My.Computer.Clipboard.Clear()
-            My.Computer.Clipboard.SetText(txt05.Text)
+            If txt05.Text <> "" Then My.Computer.Clipboard.SetText(txt05.Text)
         End If
     End Sub
     Private Sub but06_Click(sender As Object, e As EventArgs) Handles but06.Click
         If mode = "run" Then
             My.Computer.Clipboard.Clear()
-            My.Computer.Clipboard.SetText(txt06.Text)
+            If txt06.Text <> "" Then My.Computer.Clipboard.SetText(txt06.Text)
         End If
     End Sub
     Private Sub but07_Click(sender As Object, e As EventArgs) Handles but07.Click
         If mode = "run" Then
             My.Computer.Clipboard.Clear()
-            My.Computer.Clipboard.SetText(txt07.Text)
+            If txt07.Text <> "" Then My.Computer.Clipboard.SetText(txt07.Text)
         End If
     End Sub
     Private Sub but08_Click(sender As Object, e As EventArgs) Handles but08.Click
         If mode = "run" Then
             My.Computer.Clipboard.Clear()
-            My.Computer.Clipboard.SetText(txt08.Text)
+            If txt08.Text <> "" Then My.Computer.Clipboard.SetText(txt08.Text)
         End If
     End Sub
     Private Sub but09_Click(sender As Object, e As EventArgs) Handles but09.Click
         If mode = "run" Then
             My.Computer.Clipboard.Clear()
-            My.Computer.Clipboard.SetText(txt09.Text)
+            If txt09.Text <> "" Then My.Computer.Clipboard.SetText(txt09.Text)
         End If
     End Sub
     Private Sub but10_Click(sender As Object, e As EventArgs) Handles but10.Click
         If mode = "run" Then
             My.Computer.Clipboard.Clear()
-            My.Computer.Clipboard.SetText(txt10.Text)
+            If txt10.Text <> "" Then My.Computer.Clipboard.SetText(txt10.Text)
         End If
     End Sub
     Private Sub butrun_Click(sender As Object, e As EventArgs) Handles butrun.Click, RunToolStripMenuItem.Click

@@ -80,6 +80,9 @@ Public Class ScratchTests
         Dim f = Start()
         ClickBox(f.but03)
         Assert.Equal("text 3", Clipboard.GetText())
+        f.txt04.Text = ""
+        ClickBox(f.but04)
+        Assert.Equal("", Clipboard.GetText())
         f.butedit.PerformClick()
         Clipboard.SetText("kept")
         ClickBox(f.but10)
