@@ -125,9 +125,10 @@ Public Class scratch
             SaveFileDialog1.Filter = "txt files|*.txt"
             If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
                 System.IO.File.WriteAllText(SaveFileDialog1.FileName, datafile)
+                backupdir = IO.Path.GetDirectoryName(SaveFileDialog1.FileName) 'store the last used directory for replay as the next suggested directory.
             End If
-            backupdir = SaveFileDialog1.FileName 'store the last used directory for replay as the next suggested directory.
         Catch ex As Exception
+            MsgBox("Error saving data: " + ex.Message)
         End Try
     End Sub
 
@@ -162,8 +163,10 @@ Public Class scratch
             If loader.ShowDialog() = DialogResult.OK Then
                 extent = loader.FileName.Substring((loader.FileName.LastIndexOf(".")))
                 ffile = loader.FileName
+            Else
+                Exit Sub
             End If
-            backupdir = ffile
+            backupdir = IO.Path.GetDirectoryName(ffile)
             Dim in1 As New IO.StreamReader(ffile)
             datafile = in1.ReadToEnd 'read all in file
             in1.Close()
@@ -255,7 +258,11 @@ Public Class scratch
         ' Always writes to the working-directory startup file and replaces any existing content
         ' without asking.
         ffile = progdir + "scratchdata.txt"
-        IO.File.WriteAllText(ffile, datafile)
+        Try
+            IO.File.WriteAllText(ffile, datafile)
+        Catch ex As Exception
+            MsgBox("Error saving data: " + ex.Message)
+        End Try
     End Sub
     ''' <summary>
     ''' Runs once at startup. If scratchdata.txt is absent, the boxes keep their empty designer

@@ -43,6 +43,35 @@ Public Class ScratchTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>
+    ''' Clicks a menu item that opens modal windows and answers them as they come: a file dialog gets
+    ''' fileName and its Open or Save button, or Cancel when fileName is Nothing; a message box gets OK.
+    ''' Returns the texts of the message boxes.
+    ''' </summary>
+    Private Function Answering(item As ToolStripMenuItem, fileName As String) As List(Of String)
+        Dim messages As New List(Of String)
+        Dim seen As New HashSet(Of Form)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each w In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible AndAlso seen.Add(x)).ToList()
+                                       Dim buttons = w.Controls.OfType(Of Button)()
+                                       If w.GetType().Name = "MessageBoxForm" Then
+                                           messages.Add(w.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(w))
+                                           w.BeginInvoke(New Action(AddressOf buttons.First().PerformClick))
+                                       ElseIf fileName Is Nothing Then
+                                           w.BeginInvoke(New Action(AddressOf buttons.Single(Function(b) b.Text = "Cancel").PerformClick))
+                                       Else
+                                           w.Controls.OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                                           w.BeginInvoke(New Action(AddressOf buttons.Single(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick))
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            item.PerformClick()
+        End Using
+        Return messages
+    End Function
+
     Private Sub AssertMode(f As scratch, mode As String, back As Color, labels As Color)
         Assert.Equal(mode, f.mode)
         Assert.Equal(back, f.BackColor)
@@ -115,6 +144,34 @@ Public Class ScratchTests
         f.SaveAsStartupFilerToolStripMenuItem.PerformClick()
         Assert.Equal(tenPairs, IO.File.ReadAllText(IO.Path.Combine(dir, "scratchdata.txt")))
         Assert.Equal(tenPairs, Boxes(Start()))
+        Using IO.File.Open(IO.Path.Combine(dir, "scratchdata.txt"), IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
+            Assert.StartsWith("Error saving data: ", Answering(f.SaveAsStartupFilerToolStripMenuItem, Nothing).Single())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadDataShowsTheChosenFileAndCancelKeepsTheShownEntries()
+        IO.File.WriteAllText(IO.Path.Combine(dir, "scratchdata.txt"), tenPairs)
+        Dim other = tenPairs.Replace("text", "other")
+        IO.File.WriteAllText(IO.Path.Combine(dir, "other.txt"), other)
+        Dim f = Start()
+        Assert.Empty(Answering(f.LoadDataToolStripMenuItem, IO.Path.Combine(dir, "other.txt")))
+        Assert.Equal(other, Boxes(f))
+        f.txt01.Text = "typed"
+        Assert.Empty(Answering(f.LoadDataToolStripMenuItem, Nothing))
+        Assert.Equal("typed", f.txt01.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsLocationChoiceWritesThePairsAndTellsWhenTheFileIsLocked()
+        IO.File.WriteAllText(IO.Path.Combine(dir, "scratchdata.txt"), tenPairs)
+        Dim f = Start()
+        Dim chosen = IO.Path.Combine(dir, "chosen.txt")
+        Assert.Empty(Answering(f.SaveDisplayedDataToolStripMenuItem, chosen))
+        Assert.Equal(tenPairs, IO.File.ReadAllText(chosen))
+        Using IO.File.Open(chosen, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
+            Assert.StartsWith("Error saving data: ", Answering(f.SaveDisplayedDataToolStripMenuItem, chosen).Last())
+        End Using
     End Sub
 
     <Fact>
