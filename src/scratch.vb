@@ -274,7 +274,11 @@ Public Class scratch
             Dim in1 As New IO.StreamReader(ffile)
             datafile = in1.ReadToEnd 'read all in file
             in1.Close()
-            getdata()
+            Try
+                getdata()
+            Catch ex As Exception
+                MsgBox("Error 'settingsload" + ex.Message)
+            End Try
         End If
     End Sub
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
