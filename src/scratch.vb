@@ -116,7 +116,6 @@ Public Class scratch
         My.Computer.Clipboard.SetText(progdir)
     End Sub
     Private Sub SaveDisplayedDataToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveDisplayedDataToolStripMenuItem.Click
-        Dim saver As New SaveFileDialog
         setdata()
         Try
             If backupdir <> "" Then
