@@ -160,7 +160,7 @@ Public Class scratch
             loader.Filter = "txt files|*.txt"
             loader.Title = "Select the desired file"
             If loader.ShowDialog() = DialogResult.OK Then
-                extent = loader.FileName.Substring((loader.FileName.LastIndexOf(".")))
+                extent = loader.FileName.Substring(loader.FileName.LastIndexOf("."))
                 ffile = loader.FileName
             Else
                 Exit Sub
