@@ -308,8 +308,8 @@ Public Class scratch
     Private Sub ClearAllTextBoxesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearAllTextBoxesToolStripMenuItem.Click
         Dim ans As Byte
         ans = MsgBox("This will clear all text boxes. Proceed yes or no?", vbYesNoCancel)
-        ' 6 is the Yes result. No and Cancel both leave the boxes unchanged.
-        If ans = 6 Then
+        ' No and Cancel both leave the boxes unchanged.
+        If ans = vbYes Then
             allclear()
         End If
     End Sub
